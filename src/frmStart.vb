@@ -9,7 +9,7 @@ Public Class frmStart
             lblAdobeOnline.Visible = True
         Catch ex As Exception
             MsgBox("Die Internetverbindung zu:" & vbCrLf &
-                   "www.adobe.com/dekann nicht hergestellt werden!", MsgBoxStyle.Critical, "TORVILIO-Kanalbau-Setup: Fehler")
+                   "www.adobe.com/de" & vbCrLf & "kann nicht hergestellt werden!", MsgBoxStyle.Critical, "TORVILIO-Kanalbau-Setup: Fehler")
         End Try
     End Sub
 
