@@ -24,9 +24,8 @@ Public Class frmStart
     Private Sub cmdDRSK_Click(sender As Object, e As EventArgs) Handles cmdDRSK.Click
         Try
 
-            ' CurDir is the working directory, which need not be the launcher's own folder, and
-            ' the setup path is resolved against it.
-            sApplPfad = CurDir()
+            ' The setup is looked for below the launcher's own folder, wherever it was started from.
+            sApplPfad = Application.StartupPath
             ' A drive root already ends in a backslash: "D:\" stays as it is, while "D:\Inst"
             ' becomes "D:\Inst\".
             If Strings.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad & "\"

@@ -1,7 +1,7 @@
 Public Class frmStartTests
 
     Private Const Fehler As String = "TORVILIO-Kanalbau-Setup: Fehler"
-    Private Shared ReadOnly StubsDir As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
+    Private Const Title As String = "^TORVILIO-Kanalbau 11 installieren$"
 
     ' Clicks a button of the shown form; a message box that the click opens is closed by a timer,
     ' and its title is returned (Nothing when none opened).
@@ -27,21 +27,40 @@ Public Class frmStartTests
         End Using
     End Function
 
+    Private Shared Function Windows(name As String) As String()
+        Return Xdotool("search --onlyvisible --name """ & name & """").Split(vbLf)
+    End Function
+
+    ' Waits up to 30 seconds, while app runs, for a shown window whose name matches and that isn't one of before;
+    ' the tests' own forms can leave windows of the same name.
+    Private Shared Function WaitForNewWindow(app As Process, name As String, before As String()) As String
+        Dim window As String = Nothing
+        For i = 1 To 60
+            window = Windows(name).Except(before).FirstOrDefault()
+            If window IsNot Nothing OrElse app.HasExited Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Return window
+    End Function
+
+    ' Starts the launcher as a child process from another folder than its own, and finds its window.
+    Private Shared Function StartLauncher(ByRef window As String) As Process
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LansaTro.exe") & """") With {.WorkingDirectory = Path.GetTempPath(), .UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim before = Windows(Title)
+        Dim app = Process.Start(start)
+        window = WaitForNewWindow(app, Title, before)
+        Threading.Thread.Sleep(2000)
+        Return app
+    End Function
+
     <Fact>
     Public Sub StartsWithItsTitleAndBeendenEndsIt()
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LansaTro.exe") & """") With {.WorkingDirectory = StubsDir, .UseShellExecute = False}
-        Using app = Process.Start(start)
+        Dim window As String = Nothing
+        Using app = StartLauncher(window)
             Try
-                Dim window = ""
-                For i = 1 To 60
-                    window = Xdotool("search --name ""^TORVILIO-Kanalbau 11 installieren$""")
-                    If window <> "" OrElse app.HasExited Then Exit For
-                    Threading.Thread.Sleep(500)
-                Next
-                Assert.NotEqual("", window)
-                Threading.Thread.Sleep(2000)
+                Assert.NotNull(window)
                 ' The focus starts on cmdAdobeReader; three tabs lead to cmdEnd.
-                Xdotool("windowfocus --sync " & window.Split(vbLf)(0) & " key Tab Tab Tab space")
+                Xdotool("windowfocus --sync " & window & " key Tab Tab Tab space")
                 Assert.True(app.WaitForExit(20000))
                 Assert.Equal(0, app.ExitCode)
             Finally
@@ -62,26 +81,28 @@ Public Class frmStartTests
     End Sub
 
     <Fact>
-    Public Sub InstallStartsTheSetupBelowTheCurrentDirectoryOrShowsItsError()
-        Dim before = CurDir()
-        Dim empty = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        Try
-            Using form As New frmStart
-                form.Show()
-                ChDir(StubsDir)
-                Assert.Null(Click(form, "cmdDRSK"))
-                Assert.True(form.Controls("lblDRSKSetup").Visible)
-                Assert.Equal(StubsDir & "\Setup\TORVILIO-Kanalbau-Setup\setup.exe", form.sAccRuntime)
-            End Using
-            Using form As New frmStart
-                form.Show()
-                ChDir(empty)
-                Assert.Equal(Fehler, Click(form, "cmdDRSK"))
-                Assert.False(form.Controls("lblDRSKSetup").Visible)
-            End Using
-        Finally
-            ChDir(before)
-            Directory.Delete(empty)
-        End Try
+    Public Sub InstallStartsTheSetupBesideTheLauncherFromAnyFolderOrShowsItsError()
+        Dim window As String = Nothing
+        Using app = StartLauncher(window)
+            Try
+                Assert.NotNull(window)
+                ' Mono writes a label's UTF-8 text into the Latin-1 window name, so xdotool reads the tick "ü" as "Ã¼".
+                Dim ticks = Windows("^Ã¼$")
+                ' Two tabs lead from cmdAdobeReader to cmdDRSK; the setup stand-in prints its folder.
+                Xdotool("windowfocus --sync " & window & " key Tab Tab space")
+                Dim line = app.StandardOutput.ReadLineAsync()
+                Assert.True(line.Wait(20000))
+                Assert.Equal("TORVILIO-Kanalbau-Setup gestartet in " & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Setup", "TORVILIO-Kanalbau-Setup"), line.Result)
+                Assert.NotNull(WaitForNewWindow(app, "^Ã¼$", ticks))
+            Finally
+                If Not app.HasExited Then app.Kill()
+            End Try
+        End Using
+        ' The test host's own folder holds no Setup folder.
+        Using form As New frmStart
+            form.Show()
+            Assert.Equal(Fehler, Click(form, "cmdDRSK"))
+            Assert.False(form.Controls("lblDRSKSetup").Visible)
+        End Using
     End Sub
 End Class
