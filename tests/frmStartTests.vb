@@ -43,24 +43,25 @@ Public Class frmStartTests
         Return window
     End Function
 
-    ' Starts the launcher as a child process from another folder than its own, and finds its window.
-    Private Shared Function StartLauncher(ByRef window As String) As Process
+    ' Starts the launcher as a child process from another folder than its own and presses the keys in its window;
+    ' the focus starts on cmdAdobeReader.
+    Private Shared Function StartLauncherAndPress(keys As String) As Process
         Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LansaTro.exe") & """") With {.WorkingDirectory = Path.GetTempPath(), .UseShellExecute = False, .RedirectStandardOutput = True}
         Dim before = Windows(Title)
         Dim app = Process.Start(start)
-        window = WaitForNewWindow(app, Title, before)
+        Dim window = WaitForNewWindow(app, Title, before)
+        If window Is Nothing AndAlso Not app.HasExited Then app.Kill()
+        Assert.NotNull(window)
         Threading.Thread.Sleep(2000)
+        Xdotool("windowfocus --sync " & window & " key " & keys)
         Return app
     End Function
 
     <Fact>
     Public Sub StartsWithItsTitleAndBeendenEndsIt()
-        Dim window As String = Nothing
-        Using app = StartLauncher(window)
+        ' Three tabs lead to cmdEnd.
+        Using app = StartLauncherAndPress("Tab Tab Tab space")
             Try
-                Assert.NotNull(window)
-                ' The focus starts on cmdAdobeReader; three tabs lead to cmdEnd.
-                Xdotool("windowfocus --sync " & window & " key Tab Tab Tab space")
                 Assert.True(app.WaitForExit(20000))
                 Assert.Equal(0, app.ExitCode)
             Finally
@@ -82,14 +83,11 @@ Public Class frmStartTests
 
     <Fact>
     Public Sub InstallStartsTheSetupBesideTheLauncherFromAnyFolderOrShowsItsError()
-        Dim window As String = Nothing
-        Using app = StartLauncher(window)
+        ' Mono writes a label's UTF-8 text into the Latin-1 window name, so xdotool reads the tick "ü" as "Ã¼".
+        Dim ticks = Windows("^Ã¼$")
+        ' Two tabs lead to cmdDRSK; the setup stand-in prints its folder.
+        Using app = StartLauncherAndPress("Tab Tab space")
             Try
-                Assert.NotNull(window)
-                ' Mono writes a label's UTF-8 text into the Latin-1 window name, so xdotool reads the tick "ü" as "Ã¼".
-                Dim ticks = Windows("^Ã¼$")
-                ' Two tabs lead from cmdAdobeReader to cmdDRSK; the setup stand-in prints its folder.
-                Xdotool("windowfocus --sync " & window & " key Tab Tab space")
                 Dim line = app.StandardOutput.ReadLineAsync()
                 Assert.True(line.Wait(20000))
                 Assert.Equal("TORVILIO-Kanalbau-Setup gestartet in " & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Setup", "TORVILIO-Kanalbau-Setup"), line.Result)
