@@ -1,7 +1,7 @@
 Public Class frmStart
 
     Public sApplPfad As String
-    Public sAccRuntime As String
+    Public sSetupPfad As String
 
     Private Sub cmdAdobeReader_Click(sender As Object, e As EventArgs) Handles cmdAdobeReader.Click
         Try
@@ -29,8 +29,8 @@ Public Class frmStart
             ' A drive root already ends in a backslash: "D:\" stays as it is, while "D:\Inst"
             ' becomes "D:\Inst\".
             If Strings.Right(sApplPfad, 1) <> "\" Then sApplPfad = sApplPfad & "\"
-            sAccRuntime = sApplPfad & "Setup\TORVILIO-Kanalbau-Setup\setup.exe"
-            Process.Start(sAccRuntime)
+            sSetupPfad = sApplPfad & "Setup\TORVILIO-Kanalbau-Setup\setup.exe"
+            Process.Start(sSetupPfad)
             ' Reached only if Process.Start did not throw, so the tick means setup was launched,
             ' not finished.
             lblDRSKSetup.Visible = True
