@@ -70,10 +70,12 @@ Public Class frmStartTests
         End Using
     End Sub
 
+    ' The download pages can't be opened here, and the test host's own folder holds no Setup folder.
     <Theory>
     <InlineData("cmdAdobeReader", "lblAdobeOnline")>
     <InlineData("cmdRuntime", "lblRuntimeSetup")>
-    Public Sub DownloadThatCantBeOpenedShowsItsErrorAndNoTick(button As String, tick As String)
+    <InlineData("cmdDRSK", "lblDRSKSetup")>
+    Public Sub ButtonWhoseTargetCantBeOpenedShowsItsErrorAndNoTick(button As String, tick As String)
         Using form As New frmStart
             form.Show()
             Assert.Equal(Fehler, Click(form, button))
@@ -82,7 +84,7 @@ Public Class frmStartTests
     End Sub
 
     <Fact>
-    Public Sub InstallStartsTheSetupBesideTheLauncherFromAnyFolderOrShowsItsError()
+    Public Sub InstallStartsTheSetupBesideTheLauncherFromAnyFolder()
         ' Mono writes a label's UTF-8 text into the Latin-1 window name, so xdotool reads the tick "ü" as "Ã¼".
         Dim ticks = Windows("^Ã¼$")
         ' Two tabs lead to cmdDRSK; the setup stand-in prints its folder.
@@ -95,12 +97,6 @@ Public Class frmStartTests
             Finally
                 If Not app.HasExited Then app.Kill()
             End Try
-        End Using
-        ' The test host's own folder holds no Setup folder.
-        Using form As New frmStart
-            form.Show()
-            Assert.Equal(Fehler, Click(form, "cmdDRSK"))
-            Assert.False(form.Controls("lblDRSKSetup").Visible)
         End Using
     End Sub
 End Class
